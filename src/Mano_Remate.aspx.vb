@@ -370,7 +370,8 @@ Partial Public Class Mano_Remate
         ' Palo stays, so only higher strains remain.
         If SeleccionNivel > Nivel Then Palo = ""
         Posibles_remates(Nivel, Palo, Doblo, Pass)
-        ' Three passes in a row close the bidding, so every bidding control is hidden.
+        ' Three passes in a row close the bidding, so every bidding control is hidden and the
+        ' cards of the seat after the last contract bidder are offered for the opening lead.
         If Pass > 2 Then
             ibu_Alert.Visible = False
             ibu_Nivel1.Visible = False
@@ -388,6 +389,7 @@ Partial Public Class Mano_Remate
             ibu_Pass.Visible = False
             ibu_Doblo.Visible = False
             ibu_Redoblo.Visible = False
+            Salida(PC_Remate)
         End If
     End Sub
     ''' <summary>
