@@ -370,9 +370,10 @@ Partial Public Class Mano_Remate
         ' Palo stays, so only higher strains remain.
         If SeleccionNivel > Nivel Then Palo = ""
         Posibles_remates(Nivel, Palo, Doblo, Pass)
-        ' Three passes in a row close the bidding, so every bidding control is hidden and the
-        ' cards of the seat after the last contract bidder are offered for the opening lead.
-        If Pass > 2 Then
+        ' Three passes in a row after a contract bid, or four with none, close the bidding, so
+        ' every bidding control is hidden and the cards of the seat after the last contract
+        ' bidder, if any, are offered for the opening lead.
+        If Pass > 3 Or (Pass > 2 And Nivel > 0) Then
             ibu_Alert.Visible = False
             ibu_Nivel1.Visible = False
             ibu_Nivel2.Visible = False
@@ -425,6 +426,7 @@ Partial Public Class Mano_Remate
                 If Nivel = 4 Then ibu_Nivel4.Visible = False
                 If Nivel = 5 Then ibu_Nivel5.Visible = False
                 If Nivel = 6 Then ibu_Nivel6.Visible = False
+                If Nivel = 7 Then ibu_Nivel7.Visible = False
             ' Each case hides the bid strain and every lower one (T < D < C < P < NT). The
             ' strains above it keep whatever visibility they already had.
             Case "P"

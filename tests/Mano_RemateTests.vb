@@ -112,19 +112,22 @@ Public Class Mano_RemateTests
 
     <Fact>
     Public Sub Tres_pases_cierran_el_remate_y_ofrecen_la_salida_del_siguiente_al_contrato()
-        ' West's 1T resets the count of passes; after three more, North (after West) leads.
-        Pujar("ibu_Pass", "ibu_Nivel1", "ibu_Trebol", "ibu_Pass", "ibu_Pass")
+        ' Three passes before any contract leave East free to open. East's 1T resets the
+        ' count of passes; after three more, South (after East) leads.
+        Pujar("ibu_Pass", "ibu_Pass", "ibu_Pass")
+        Assert.True(obj_Navegador.Visible("ibu_Nivel1"))
+        Pujar("ibu_Nivel1", "ibu_Trebol", "ibu_Pass", "ibu_Pass")
         Assert.True(obj_Navegador.Visible("ibu_Pass"))
         Pujar("ibu_Pass")
         For Each Control As String In {"ibu_Nivel1", "ibu_Nivel7", "ibu_Trebol", "ibu_NT", "ibu_Pass", "ibu_Doblo", "ibu_Alert", "ibu_Incognita"}
             Assert.False(obj_Navegador.Visible(Control), Control)
         Next
         Assert.True(obj_Navegador.Visible("lbl_Salida"))
-        Assert.Equal({"AP", "KP", "10P", "9P", "2P", "QC", "3C", "JD", "7D", "4D", "KT", "8T", "5T"}, obj_Navegador.Cartas())
+        Assert.Equal({"JP", "5P", "3P", "JC", "7C", "2C", "AD", "KD", "3D", "QT", "JT", "7T", "4T"}, obj_Navegador.Cartas())
 
-        Pujar("img_S_10P")
+        Pujar("img_S_JP")
         Assert.EndsWith("/Apelaciones.aspx", obj_Navegador.Direccion.ToString())
-        Assert.Equal("10P", CStr(obj_Sitio.Consulta("SELECT rem_Texto FROM Remates WHERE rem_Mano = @p0 AND rem_PC = @p1", Mano, "X")))
+        Assert.Equal("JP", CStr(obj_Sitio.Consulta("SELECT rem_Texto FROM Remates WHERE rem_Mano = @p0 AND rem_PC = @p1", Mano, "X")))
     End Sub
 
     <Fact>
