@@ -20,7 +20,7 @@ Partial Public Class Mano_Remate
     End Sub
 
     Private Sub Page_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ds_Manos As New DataSet(), ds_Mano As New DataSet, dr_Mano As DataRow
+        Dim ds_Mano As New DataSet, dr_Mano As DataRow
         hli_Lista.Text = "Apelaciones"
         hli_Lista.NavigateUrl = "Apelaciones.aspx"
 
@@ -329,7 +329,6 @@ Partial Public Class Mano_Remate
     Private Sub Leer_Remate(ByVal SeleccionNivel As Byte)
         Dim ds_Remates As New DataSet
         Dim Nivel As Byte = 0, Palo As String = "", Doblo As String = ""
-        Dim Texto As String
         Dim Pass As Byte = 0
         obj_Remate.Leer(Session("Mano"), tab_Remates, False, False)
         Dim PC_Remate As String, PC_Doblo As String
@@ -353,7 +352,6 @@ Partial Public Class Mano_Remate
                     Doblo = "No"
                 End If
             End If
-            Texto = dr_Remate("rem_Texto")
             If IsNumeric(Left(dr_Remate("rem_Texto"), 1)) Then
                 PC_Remate = dr_Remate("rem_PC")
             End If
