@@ -1,6 +1,6 @@
 ''' <summary>
-''' The jobs of the hand page, through the start page as a user reaches it. Every test opens a
-''' hand of its own, dealt by South, in a session of its own.
+''' What a user does on the hand page, reached through the start page as a user reaches it. Every
+''' test opens a hand of its own, dealt by South, in a session of its own.
 ''' </summary>
 Public Class Mano_RemateTests
     Implements IClassFixture(Of Sitio)
